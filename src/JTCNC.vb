@@ -39,9 +39,11 @@ Public Class JTCNC
         Next n
         yearset = Now()
         thisyear = Year(yearset)
-        ' Assumes index 15 is the year 2010 and that each later year is one index higher, so 2024
-        ' gives 29. Setting ComboBox1 moves the other two lists through its handler.
-        dn = 15 + thisyear - 2010
+        ' Index 15 is the year 2010 and each later year is one index lower, so 2024 gives 1. A year
+        ' past the table's last, 2025 at index 0, opens on index 0. Setting ComboBox1 moves the
+        ' other two lists through its handler.
+        dn = 15 - (thisyear - 2010)
+        If dn < 0 Then dn = 0
         ComboBox1.SelectedIndex = dn
         Application.DoEvents()
     End Sub
