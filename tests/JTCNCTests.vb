@@ -15,15 +15,6 @@ Public Class JTCNCTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub AssertRow(form As JTCNC, index As Integer, western As String, romaji As String, kanji As String)
-        For n = 1 To 3
-            Assert.Equal(index, Box(form, n).SelectedIndex)
-        Next
-        Assert.Equal(western, Box(form, 1).Text)
-        Assert.Equal(romaji, Box(form, 2).Text)
-        Assert.Equal(kanji, Box(form, 3).Text)
-    End Sub
-
     <Fact>
     Public Sub StartFillsListsNewestFirstAndOpensOnThisYear()
         Using form = Started()
@@ -42,29 +33,21 @@ Public Class JTCNCTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub WesternPickMovesOtherListsToThatRow()
+    ' Western: table row 61 is the second "749" row, which the year text alone cannot find.
+    ' Romaji: "Jōwa 1" stands for 1345 (row 657) and for 834 (row 146).
+    <Theory>
+    <InlineData(1, 61, "749", "Tenpyō-kanpō 1 until Jul 1 & Tenpyōshōhō 1 from Jul 2", "7月1日まで天平感宝元年&7月2日から天平勝宝元年")>
+    <InlineData(2, 657, "1345", "Jōwa 1", "貞和元年")>
+    <InlineData(3, 1, "645", "Taika 1", "大化元年")>
+    Public Sub PickInOneListMovesOtherListsToThatRow(list As Integer, row As Integer, western As String, romaji As String, kanji As String)
         Using form = Started()
-            ' Table row 61 is the second "749" row; the year text alone would find row 60.
-            Box(form, 1).SelectedIndex = 1337 - 61
-            AssertRow(form, 1337 - 61, "749", "Tenpyō-kanpō 1 until Jul 1 & Tenpyōshōhō 1 from Jul 2", "7月1日まで天平感宝元年&7月2日から天平勝宝元年")
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub RomajiPickMovesOtherListsToThatRow()
-        Using form = Started()
-            ' "Jōwa 1" stands for 1345 (row 657) and for 834 (row 146).
-            Box(form, 2).SelectedIndex = 1337 - 657
-            AssertRow(form, 1337 - 657, "1345", "Jōwa 1", "貞和元年")
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub KanjiPickMovesOtherListsToThatRow()
-        Using form = Started()
-            Box(form, 3).SelectedIndex = 1337 - 1
-            AssertRow(form, 1337 - 1, "645", "Taika 1", "大化元年")
+            Box(form, list).SelectedIndex = 1337 - row
+            For n = 1 To 3
+                Assert.Equal(1337 - row, Box(form, n).SelectedIndex)
+            Next
+            Assert.Equal(western, Box(form, 1).Text)
+            Assert.Equal(romaji, Box(form, 2).Text)
+            Assert.Equal(kanji, Box(form, 3).Text)
         End Using
     End Sub
 
