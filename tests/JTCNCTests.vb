@@ -22,8 +22,10 @@ Public Class JTCNCTests
                 Assert.Equal(1337, Box(form, n).Items.Count)
             Next
             Assert.Equal("2025", Box(form, 1).Items(0))
-            Assert.Equal("Heisei 37", Box(form, 2).Items(0))
-            Assert.Equal("平成37年", Box(form, 3).Items(0))
+            Assert.Equal("Reiwa 7", Box(form, 2).Items(0))
+            Assert.Equal("令和7年", Box(form, 3).Items(0))
+            Assert.Equal("Heisei 31 until 4/30 & Reiwa 1 from 5/1", Box(form, 2).Items(6))
+            Assert.Equal("4月30日まで平成31年&5月1日から令和元年", Box(form, 3).Items(6))
             Assert.NotNull(form.BackgroundImage)
             Assert.NotNull(form.Icon)
             Dim thisYear = Math.Min(Now.Year, 2025)
