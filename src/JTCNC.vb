@@ -10,13 +10,13 @@ Public Class JTCNC
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Visible = False
         LinkLabel1.Visible = False
-        TextBox1.Text = "LORROFEN NengoConvert Ver. 1.0" + Chr(13) + Chr(10)
-        TextBox1.Text = TextBox1.Text + "Copyright © 2010" + Chr(13) + Chr(10)
-        TextBox1.Text = TextBox1.Text + "Sample Language Partners" + Chr(13) + Chr(10)
-        TextBox1.Text = TextBox1.Text + "for Windows XP, Vista, and Windows 7" + Chr(13) + Chr(10)
-        TextBox1.Text = TextBox1.Text + "Go to" + Chr(13) + Chr(10)
+        TextBox1.Text = "LORROFEN NengoConvert Ver. 1.0" + vbCrLf
+        TextBox1.Text = TextBox1.Text + "Copyright © 2010" + vbCrLf
+        TextBox1.Text = TextBox1.Text + "Sample Language Partners" + vbCrLf
+        TextBox1.Text = TextBox1.Text + "for Windows XP, Vista, and Windows 7" + vbCrLf
+        TextBox1.Text = TextBox1.Text + "Go to" + vbCrLf
         ' This blank line leaves room for LinkLabel1, which sits on top of the text box.
-        TextBox1.Text = TextBox1.Text + "                          " + Chr(13) + Chr(10)
+        TextBox1.Text = TextBox1.Text + "                          " + vbCrLf
         TextBox1.Text = TextBox1.Text + "to download the lastest free version."
         JTCW1.Infuse()
         dn = 1337
